@@ -6,8 +6,8 @@ Public Class Form1
 
     ''' <summary>
     ''' Parses depth, period and height, then fills the linear outputs and the third-order ones.
-    ''' Double.Parse uses the current culture and throws FormatException on blank or non-numeric
-    ''' input, before any output is changed.
+    ''' Inputs are read in the current culture; a blank or non-numeric one shows a message and
+    ''' changes no output.
     ''' </summary>
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         'step 1
@@ -15,9 +15,10 @@ Public Class Form1
         Dim T As Double
         Dim H As Double
         'step 2 input
-        d = Double.Parse(Depth.Text)
-        T = Double.Parse(Period.Text)
-        H = Double.Parse(Height.Text)
+        If Not (Double.TryParse(Depth.Text, d) AndAlso Double.TryParse(Period.Text, T) AndAlso Double.TryParse(Height.Text, H)) Then
+            MessageBox.Show("請輸入數值")
+            Exit Sub
+        End If
         ' step3 Compute
         Dim Wave1 As Wave = New Wave()
         '  1st approximation
@@ -50,8 +51,8 @@ Public Class Form1
         Velocity3.Text = " "
         Group3.Text = " "
 
-        ' Inputs are reset to a single space, which Double.Parse rejects, so computing right after
-        ' a reset throws until every input is retyped.
+        ' Inputs are reset to a single space, which is not a number, so computing right after
+        ' a reset shows a message until every input is retyped.
         Depth.Text = " "
         Period.Text = " "
         Height.Text = " "

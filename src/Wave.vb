@@ -34,15 +34,18 @@ Public Class Wave
 
     ' Newton's method on omega^2 = g k tanh(kd) [1 + (ka)^2 (8cosh^4 - 8cosh^2 + 9) / (8sinh^4)],
     ' amplitude a = H / 2; a = 0 is the linear relation. The derivative is taken numerically.
+    ' NaN when it does not converge: d or T not positive, or a wave too high for its depth, where the
+    ' third-order relation has no root.
     Private Function Solve(d As Double, T As Double, a As Double, k As Double) As Double
         Dim w2 As Double = (2 * Math.PI / T) ^ 2
         Dim dk As Double
-        Do
+        For i As Integer = 1 To 100
             Dim h As Double = k * 0.000001
             dk = (Omega2(k, d, a) - w2) / ((Omega2(k + h, d, a) - Omega2(k - h, d, a)) / (2 * h))
             k = k - dk
-        Loop Until Math.Abs(dk) < 0.0000000001 * k
-        Return k
+            If Math.Abs(dk) < 0.0000000001 * k Then Return k
+        Next
+        Return Double.NaN
     End Function
 
     ' (8cosh^4 - 8cosh^2 + 9) / (8sinh^4) written as 1 + s + 9s^2/8 with s = 1/sinh^2(kd), which stays finite in deep water.

@@ -37,11 +37,22 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
-    Public Sub BlankInputThrowsAndKeepsOutputs()
+    Public Sub BlankInputShowsMessageAndKeepsOutputs()
         Dim form As Form1 = Compute("10", "8", "2")
         Dim before As String() = Shown(form)
+        ' closes the message box that the click shows
+        Dim messages As Integer = 0
+        Dim closer As New Timer With {.Interval = 200}
+        AddHandler closer.Tick, Sub()
+                                    For Each open As Form In Application.OpenForms.Cast(Of Form)().ToArray()
+                                        If TypeOf open IsNot Form1 Then messages += 1 : open.Close()
+                                    Next
+                                End Sub
+        closer.Start()
         form.Controls("Period").Text = " "
-        Assert.Throws(Of FormatException)(Sub() CType(form.Controls("Button1"), Button).PerformClick())
+        CType(form.Controls("Button1"), Button).PerformClick()
+        closer.Stop()
+        Assert.Equal(1, messages)
         Assert.Equal(before, Shown(form))
         form.Close()
     End Sub
@@ -70,5 +81,9 @@ Public Class Form1Tests
         ' shallow water: C = sqrt(g d)
         wave.Newton(0.5, 20)
         Assert.InRange(wave.C / Math.Sqrt(9.81 * 0.5), 0.99, 1.0)
+        ' a wave too high for its depth has no third-order solution: NaN, and no endless loop
+        wave.Newton(3, 12)
+        Assert.True(Task.Run(Sub() wave.Newton3(2, 12, wave.kd, wave.k, wave.C)).Wait(10000))
+        Assert.True(Double.IsNaN(wave.k3))
     End Sub
 End Class
