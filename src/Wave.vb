@@ -38,10 +38,9 @@ Public Class Wave
     ' third-order relation has no root.
     Private Function Solve(d As Double, T As Double, a As Double, k As Double) As Double
         Dim w2 As Double = (2 * Math.PI / T) ^ 2
-        Dim dk As Double
         For i As Integer = 1 To 100
             Dim h As Double = k * 0.000001
-            dk = (Omega2(k, d, a) - w2) / ((Omega2(k + h, d, a) - Omega2(k - h, d, a)) / (2 * h))
+            Dim dk As Double = (Omega2(k, d, a) - w2) / ((Omega2(k + h, d, a) - Omega2(k - h, d, a)) / (2 * h))
             k = k - dk
             If Math.Abs(dk) < 0.0000000001 * k Then Return k
         Next
