@@ -29,11 +29,8 @@ Public Class Form1
         Velocity.Text = Wave1.C.ToString("f3")
         Group.Text = Wave1.Cg.ToString("f3")
         ' 3rd approximation
-        Dim kd As Double = Wave1.kd
-        Dim k As Double = Wave1.k
-        Dim c As Double = Wave1.C
-        ' Newton3 is given the linear kd, k and C read above, so Newton must run first.
-        Wave1.Newton3(H, T, kd, k, c)           ' 3rd approx value
+        ' Newton3 is given the linear kd, k and C, so Newton must run first.
+        Wave1.Newton3(H, T, Wave1.kd, Wave1.k, Wave1.C)           ' 3rd approx value
         Freq3.Text = Wave1.k3.ToString("f3")
         Length3.Text = Wave1.L3.ToString("f3")
         Velocity3.Text = Wave1.C3.ToString("f3")
